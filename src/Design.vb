@@ -1,0 +1,3 @@
+Public Module Design
+    Public LineColor As New ColorPickerButton
+End Module
